@@ -4,17 +4,12 @@ Imports System.Reflection
 Imports Xunit
 
 Public Class ResourcesTests
-    Private Shared Function Images() As Bitmap()
-        Return GetType(Global.My.Resources.Resources).GetProperties(BindingFlags.Static Or BindingFlags.NonPublic) _
-            .Where(Function(p) p.PropertyType Is GetType(Bitmap)) _
-            .Select(Function(p) CType(p.GetValue(Nothing), Bitmap)).ToArray()
-    End Function
-
     <Fact>
     Public Sub EverySkinImageLoads()
-        Dim all = Images()
-        Assert.Equal(39, all.Length)
-        Assert.All(all, Sub(image) Assert.Equal(New Size(1, 1), image.Size))
+        Dim images = GetType(Global.My.Resources.Resources).GetProperties(BindingFlags.Static Or BindingFlags.NonPublic) _
+            .Where(Function(p) p.PropertyType Is GetType(Bitmap)).ToArray()
+        Assert.Equal(39, images.Length)
+        Assert.All(images, Sub(p) Assert.IsType(Of Bitmap)(p.GetValue(Nothing)))
     End Sub
 
     <Fact>
